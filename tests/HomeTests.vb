@@ -1,0 +1,62 @@
+Imports System.IO.Ports
+
+''' <summary>The main window without a board: start, window buttons, port list and info panel.</summary>
+<TestFixture>
+Public Class HomeTests
+    <Test>
+    Public Sub StartShowsHomeWithThePortList()
+        Dim mainForm As Form = Nothing
+        Dim listed As String() = Nothing
+        Dim check As New Timer With {.Interval = 100}
+        AddHandler check.Tick,
+            Sub()
+                If Application.OpenForms.Count = 0 Then Return
+                check.Stop()
+                mainForm = Application.OpenForms(0)
+                Dim home = DirectCast(mainForm, GUI_Home)
+                listed = home.S_COM.Items.Cast(Of String)().ToArray()
+                Assert.AreSame(Ui.Home, mainForm)
+                mainForm.Close()
+            End Sub
+        check.Start()
+        GUI_Arduino.My.MyProject.Application.Run(New String() {})
+        Assert.IsInstanceOf(Of GUI_Home)(mainForm)
+        Assert.AreEqual(SerialPort.GetPortNames(), listed)
+    End Sub
+
+    <Test>
+    Public Sub WindowSurvivesADragMinimizesAndCloses()
+        ShowHome()
+        Hover(Home)
+        Click(Home.Nascondi)
+        WaitFor(Function() Home.WindowState = FormWindowState.Minimized, "the window to minimize")
+        Home.WindowState = FormWindowState.Normal
+        Dim closing = Home
+        Click(closing.Chiudi)
+        Assert.IsTrue(closing.IsDisposed)
+    End Sub
+
+    <Test>
+    Public Sub ReloadListsThePortsAgainAndAnimates()
+        ShowHome()
+        Home.S_COM.Items.Clear()
+        Click(Home.Ricarica)
+        Assert.AreEqual(SerialPort.GetPortNames(), Home.S_COM.Items.Cast(Of String)().ToArray())
+        Assert.IsTrue(Home.TimerAnimazioni.Enabled)
+        WaitFor(Function() Not Home.TimerAnimazioni.Enabled, "the reload animation to end")
+    End Sub
+
+    <Test>
+    Public Sub InfoOpensItsPanelAndHomeClosesIt()
+        ShowHome()
+        Click(Home.Btn_Info)
+        Assert.IsTrue(Home.PanelHome.Visible)
+        Assert.IsTrue(Home.PanelHome.Controls.Contains(Info))
+        Assert.AreEqual("1.2.7_RV", Info.ListaAggornamenti.Items(2))
+        Assert.IsFalse(Home.InHome.Visible)
+        Hover(Home.BtnHome)
+        Click(Home.BtnHome)
+        Assert.IsFalse(Home.PanelHome.Visible)
+        Assert.AreEqual(Color.Gold, Home.InHome.BackColor)
+    End Sub
+End Class

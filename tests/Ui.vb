@@ -1,0 +1,76 @@
+Imports System.Reflection
+Imports System.Threading
+
+' Every WinForms call runs on the one STA thread NUnit gives the assembly, so the program's
+' default form instances (My.Forms) are the same in every test.
+<Assembly: Apartment(ApartmentState.STA)>
+
+''' <summary>Drives the program's forms as a user would: clicks, hovers and the message loop.</summary>
+Public Module Ui
+    Public ReadOnly Property Home As GUI_Home
+        Get
+            Return GUI_Arduino.My.MyProject.Forms.GUI_Home
+        End Get
+    End Property
+
+    Public ReadOnly Property Audio As GUI_Audio
+        Get
+            Return GUI_Arduino.My.MyProject.Forms.GUI_Audio
+        End Get
+    End Property
+
+    Public ReadOnly Property Info As GUI_INFO
+        Get
+            Return GUI_Arduino.My.MyProject.Forms.GUI_INFO
+        End Get
+    End Property
+
+    ''' <summary>Shows the main window as the start does, if it is not open.</summary>
+    Public Sub ShowHome()
+        Home.Show()
+        Pump(100)
+    End Sub
+
+    ''' <summary>Runs the message loop, so timers tick, for the given time.</summary>
+    Public Sub Pump(ms As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop While DateTime.Now < until
+    End Sub
+
+    ''' <summary>Runs the message loop until the condition holds, or fails after the timeout.</summary>
+    Public Sub WaitFor(condition As Func(Of Boolean), what As String, Optional timeoutMs As Integer = 5000)
+        Dim until = DateTime.Now.AddMilliseconds(timeoutMs)
+        Do Until condition()
+            If DateTime.Now > until Then Assert.Fail("timed out waiting for " & what)
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+    End Sub
+
+    Private Sub Raise(c As Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,
+                              Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Click(c As Control)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Public Sub Hover(c As Control)
+        Raise(c, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
+    End Sub
+
+    Public Sub Leave(c As Control)
+        Raise(c, "OnMouseLeave", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Moves a slider as the user's drag does: the value, then its Scroll event.</summary>
+    Public Sub Slide(t As TrackBar, value As Integer)
+        t.Value = value
+        Raise(t, "OnScroll", EventArgs.Empty)
+    End Sub
+End Module
