@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 Imports System.Threading
 
@@ -25,10 +26,59 @@ Public Module Ui
         End Get
     End Property
 
+    ''' <summary>The text of each message box shown, which a timer answers with OK.</summary>
+    Public ReadOnly MessageBoxes As New List(Of String)
+    Private WithEvents Answerer As Windows.Forms.Timer
+
     ''' <summary>Shows the main window as the start does, if it is not open.</summary>
     Public Sub ShowHome()
+        If Answerer Is Nothing Then
+            SerialEvents.Start()
+            Answerer = New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+        End If
         Home.Show()
         Pump(100)
+    End Sub
+
+    Private Sub Answer() Handles Answerer.Tick
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
+            MessageBoxes.Add(String.Join("|", From f In box.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                                              Where f.FieldType Is GetType(String) Select f.GetValue(box)))
+            box.Close()
+        Next
+    End Sub
+
+    Private BoardProcess As Process
+    Private Const BoardPort As String = "/tmp/arducenter-test-board"
+
+    ''' <summary>Starts the board stand-in with these options and returns its port.</summary>
+    Public Function StartBoard(ParamArray options As String()) As String
+        StopBoard()
+        BoardProcess = Process.Start(New ProcessStartInfo("mono", String.Join(" ", {"Board.exe", "port=" & BoardPort}.Concat(options))) With {
+            .UseShellExecute = False, .WorkingDirectory = TestContext.CurrentContext.TestDirectory})
+        WaitFor(Function() File.Exists(BoardPort), "the board's port")
+        Return BoardPort
+    End Function
+
+    Public Sub StopBoard()
+        If BoardProcess Is Nothing Then Return
+        BoardProcess.Kill()
+        BoardProcess.WaitForExit()
+        BoardProcess = Nothing
+        File.Delete(BoardPort)
+    End Sub
+
+    ''' <summary>Picks the port and clicks Connessione, as the user does.</summary>
+    Public Sub Connect(port As String)
+        ShowHome()
+        Home.S_COM.Text = port
+        Click(Home.Connessione)
+    End Sub
+
+    ''' <summary>Connects to a board started with these options and waits for its details.</summary>
+    Public Sub ConnectBoard(ParamArray options As String())
+        Connect(StartBoard(options))
+        WaitFor(Function() Home.VerID.Text <> "---NC---", "the board's details")
     End Sub
 
     ''' <summary>Runs the message loop, so timers tick, for the given time.</summary>

@@ -1,0 +1,77 @@
+''' <summary>Connecting to the board stand-in on a pseudo-terminal, and losing it.</summary>
+<TestFixture>
+Public Class ConnectionTests
+    <TearDown>
+    Public Sub Disconnect()
+        Home.Disxx()
+        StopBoard()
+    End Sub
+
+    <Test>
+    Public Sub ConnectShowsTheBoardsDetails()
+        ConnectBoard("mode=1", "board=3", "version=1.4")
+        Assert.AreEqual("Connesso", Home.info.Text)
+        Assert.AreEqual("Arduino Uno", Home.Nome.Text)
+        Assert.AreEqual("ATmega328P", Home.Cip.Text)
+        Assert.AreEqual("New Bootloader", Home.Boot.Text)
+        Assert.AreEqual(" V : 1.4", Home.VerID.Text)
+    End Sub
+
+    <Test>
+    Public Sub DeviceOfAnotherKindIsDroppedAfterTheCheck()
+        Dim shown = MessageBoxes.Count
+        Connect(StartBoard("foreign"))
+        Assert.AreEqual("Connesso", Home.info.Text)
+        WaitFor(Function() Home.info.Text = "Disconnesso", "the connect check to drop the port", 8000)
+        Assert.IsFalse(Home.SerialPort1.IsOpen)
+        Assert.IsFalse(Home.Timer1.Enabled)
+        WaitFor(Function() MessageBoxes.Count > shown, "the message")
+        StringAssert.Contains("la porta selezionata non è compatibile", MessageBoxes.Last())
+    End Sub
+
+    <Test>
+    Public Sub DisconnectPutsTheLabelsBackAndDisablesTheTabs()
+        ConnectBoard("mode=2", "board=1")
+        Assert.AreEqual("Old Bootloader", Home.Boot.Text)
+        Click(Home.Disconnetti)
+        Assert.AreEqual("Disconnesso", Home.info.Text)
+        Assert.AreEqual("------NC------", Home.Nome.Text)
+        Assert.AreEqual("------NC------", Home.Cip.Text)
+        Assert.AreEqual("-------NC-------", Home.Boot.Text)
+        Assert.AreEqual("---NC---", Home.VerID.Text)
+        Assert.IsFalse(Home.BtnHUB.Enabled Or Home.BtnAudio.Enabled Or Home.BtnFan.Enabled)
+        Assert.IsFalse(Home.SerialPort1.IsOpen)
+    End Sub
+
+    <Test>
+    Public Sub WriteAfterTheBoardHasGoneTakesTheErrorPath()
+        ConnectBoard("mode=1", "board=2")
+        Hover(Home.BtnAudio)
+        Click(Home.BtnAudio)
+        Dim shown = MessageBoxes.Count
+        StopBoard()
+        Click(Audio.BtnOFF)
+        WaitFor(Function() MessageBoxes.Count > shown, "the message")
+        StringAssert.Contains("Ops l'Arduino si è scollegato", MessageBoxes.Last())
+        Assert.AreEqual("Disconnesso", Home.info.Text)
+        Assert.IsFalse(Home.Disconnetti.Enabled)
+        Assert.IsFalse(Home.PanelHome.Visible)
+    End Sub
+
+    <Test>
+    Public Sub TabsOpenTheirPanelsWithABoard()
+        ConnectBoard("mode=1")
+        Hover(Home.BtnHUB)
+        Click(Home.BtnHUB)
+        Assert.IsTrue(Home.PanelHome.Controls.Contains(GUI_Arduino.My.MyProject.Forms.GUI_Hub_APP))
+        Click(GUI_Arduino.My.MyProject.Forms.GUI_Hub_APP.BtnMultimetro)
+        Assert.IsTrue(Home.PanelHome.Controls.Contains(GUI_Arduino.My.MyProject.Forms.GUI_Multimetro))
+        Hover(Home.BtnAudio)
+        Click(Home.BtnAudio)
+        Assert.IsTrue(Home.PanelHome.Controls.Contains(Audio))
+        Hover(Home.BtnFan)
+        Click(Home.BtnFan)
+        Assert.IsTrue(Home.PanelHome.Controls.Contains(GUI_Arduino.My.MyProject.Forms.GUI_Fan))
+        Assert.IsTrue(Home.PanelHome.Visible)
+    End Sub
+End Class
