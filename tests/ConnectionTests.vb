@@ -1,11 +1,7 @@
 ''' <summary>Connecting to the board stand-in on a pseudo-terminal, and losing it.</summary>
 <TestFixture>
 Public Class ConnectionTests
-    <TearDown>
-    Public Sub Disconnect()
-        Home.Disxx()
-        StopBoard()
-    End Sub
+    Inherits BoardTests
 
     <Test>
     Public Sub ConnectShowsTheBoardsDetails()
@@ -15,6 +11,15 @@ Public Class ConnectionTests
         Assert.AreEqual("ATmega328P", Home.Cip.Text)
         Assert.AreEqual("New Bootloader", Home.Boot.Text)
         Assert.AreEqual(" V : 1.4", Home.VerID.Text)
+    End Sub
+
+    <Test>
+    Public Sub InfoLineFollowsTheBoardsLine()
+        ConnectBoard("mode=1", "board=2", "version=1.4")
+        WaitFor(Function() Info.Dati_Seriale.Text = "Dati in arrivo: 5;2;20;255;1.4;1;1255;1;25", "the board's line")
+        OpenTab(Home.BtnAudio)
+        Click(Audio.BtnLuceMod)
+        WaitFor(Function() Info.Dati_Seriale.Text = "Dati in arrivo: 5;2;21;255;1.4;1;1255;1;25", "the board's next line")
     End Sub
 
     <Test>
@@ -46,8 +51,7 @@ Public Class ConnectionTests
     <Test>
     Public Sub WriteAfterTheBoardHasGoneTakesTheErrorPath()
         ConnectBoard("mode=1", "board=2")
-        Hover(Home.BtnAudio)
-        Click(Home.BtnAudio)
+        OpenTab(Home.BtnAudio)
         Dim shown = MessageBoxes.Count
         StopBoard()
         Click(Audio.BtnOFF)
@@ -61,17 +65,14 @@ Public Class ConnectionTests
     <Test>
     Public Sub TabsOpenTheirPanelsWithABoard()
         ConnectBoard("mode=1")
-        Hover(Home.BtnHUB)
-        Click(Home.BtnHUB)
-        Assert.IsTrue(Home.PanelHome.Controls.Contains(GUI_Arduino.My.MyProject.Forms.GUI_Hub_APP))
-        Click(GUI_Arduino.My.MyProject.Forms.GUI_Hub_APP.BtnMultimetro)
-        Assert.IsTrue(Home.PanelHome.Controls.Contains(GUI_Arduino.My.MyProject.Forms.GUI_Multimetro))
-        Hover(Home.BtnAudio)
-        Click(Home.BtnAudio)
+        OpenTab(Home.BtnHUB)
+        Assert.IsTrue(Home.PanelHome.Controls.Contains(Hub))
+        Click(Hub.BtnMultimetro)
+        Assert.IsTrue(Home.PanelHome.Controls.Contains(Multimetro))
+        OpenTab(Home.BtnAudio)
         Assert.IsTrue(Home.PanelHome.Controls.Contains(Audio))
-        Hover(Home.BtnFan)
-        Click(Home.BtnFan)
-        Assert.IsTrue(Home.PanelHome.Controls.Contains(GUI_Arduino.My.MyProject.Forms.GUI_Fan))
+        OpenTab(Home.BtnFan)
+        Assert.IsTrue(Home.PanelHome.Controls.Contains(Fan))
         Assert.IsTrue(Home.PanelHome.Visible)
     End Sub
 End Class

@@ -5,22 +5,24 @@ Imports System.IO.Ports
 Public Class HomeTests
     <Test>
     Public Sub StartShowsHomeWithThePortList()
-        Dim mainForm As Form = Nothing
+        For Each open In Application.OpenForms.OfType(Of GUI_Home)().ToArray()
+            open.Close()
+        Next
+        Dim isDefaultHome As Boolean
         Dim listed As String() = Nothing
         Dim check As New Timer With {.Interval = 100}
         AddHandler check.Tick,
             Sub()
-                If Application.OpenForms.Count = 0 Then Return
+                Dim mainForm = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.TopLevel And f.Visible)
+                If mainForm Is Nothing Then Return
                 check.Stop()
-                mainForm = Application.OpenForms(0)
-                Dim home = DirectCast(mainForm, GUI_Home)
-                listed = home.S_COM.Items.Cast(Of String)().ToArray()
-                Assert.AreSame(Ui.Home, mainForm)
+                isDefaultHome = mainForm Is Ui.Home
+                listed = Ui.Home.S_COM.Items.Cast(Of String)().ToArray()
                 mainForm.Close()
             End Sub
         check.Start()
         GUI_Arduino.My.MyProject.Application.Run(New String() {})
-        Assert.IsInstanceOf(Of GUI_Home)(mainForm)
+        Assert.IsTrue(isDefaultHome)
         Assert.AreEqual(SerialPort.GetPortNames(), listed)
     End Sub
 

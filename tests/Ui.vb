@@ -26,6 +26,24 @@ Public Module Ui
         End Get
     End Property
 
+    Public ReadOnly Property Fan As GUI_Fan
+        Get
+            Return GUI_Arduino.My.MyProject.Forms.GUI_Fan
+        End Get
+    End Property
+
+    Public ReadOnly Property Hub As GUI_Hub_APP
+        Get
+            Return GUI_Arduino.My.MyProject.Forms.GUI_Hub_APP
+        End Get
+    End Property
+
+    Public ReadOnly Property Multimetro As GUI_Multimetro
+        Get
+            Return GUI_Arduino.My.MyProject.Forms.GUI_Multimetro
+        End Get
+    End Property
+
     ''' <summary>The text of each message box shown, which a timer answers with OK.</summary>
     Public ReadOnly MessageBoxes As New List(Of String)
     Private WithEvents Answerer As Windows.Forms.Timer
@@ -114,8 +132,10 @@ Public Module Ui
         Raise(c, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
     End Sub
 
-    Public Sub Leave(c As Control)
-        Raise(c, "OnMouseLeave", EventArgs.Empty)
+    ''' <summary>Hovers a tab, which shows its bar, then clicks it.</summary>
+    Public Sub OpenTab(tab As Control)
+        Hover(tab)
+        Click(tab)
     End Sub
 
     ''' <summary>Moves a slider as the user's drag does: the value, then its Scroll event.</summary>
@@ -124,3 +144,12 @@ Public Module Ui
         Raise(t, "OnScroll", EventArgs.Empty)
     End Sub
 End Module
+
+''' <summary>Fixtures that connect to a board stand-in: each test ends disconnected, its board stopped.</summary>
+Public MustInherit Class BoardTests
+    <TearDown>
+    Public Sub Disconnect()
+        Home.Disxx()
+        StopBoard()
+    End Sub
+End Class
