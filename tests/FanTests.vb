@@ -77,7 +77,7 @@ Public Class FanTests
         Assert.IsFalse(Fan.RST_Fan.Enabled)
         Dim shown = MessageBoxes.Count
         Dim debugHome = Home
-        debugHome.VeersioneAPP.GetType().GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(debugHome.VeersioneAPP, {EventArgs.Empty})
+        DoubleClick(debugHome.VeersioneAPP)
         StringAssert.Contains("Modalità debug attiva", MessageBoxes(shown))
         Assert.IsTrue(debugHome.Avviso.Visible)
         StringAssert.Contains("Modalità Debug Attiva", debugHome.Avviso.Text)

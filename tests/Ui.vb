@@ -102,10 +102,7 @@ Public Module Ui
     ''' <summary>Runs the message loop, so timers tick, for the given time.</summary>
     Public Sub Pump(ms As Integer)
         Dim until = DateTime.Now.AddMilliseconds(ms)
-        Do
-            Application.DoEvents()
-            Thread.Sleep(5)
-        Loop While DateTime.Now < until
+        WaitFor(Function() DateTime.Now >= until, "the time to pass", ms + 1000)
     End Sub
 
     ''' <summary>Runs the message loop until the condition holds, or fails after the timeout.</summary>
@@ -126,6 +123,10 @@ Public Module Ui
 
     Public Sub Click(c As Control)
         Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Public Sub DoubleClick(c As Control)
+        Raise(c, "OnDoubleClick", EventArgs.Empty)
     End Sub
 
     Public Sub Hover(c As Control)

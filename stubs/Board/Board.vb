@@ -1,9 +1,10 @@
 ' Stand-in for the Arduino board and its firmware: no board is attached here. It shows itself as
 ' a serial port on a pseudo-terminal, linked where SerialPort.GetPortNames() lists it:
 '   mono Board.exe mode=2 board=3 version=1.4 temp=31
-' While the port is open, every 100 ms it sends "5;board;state;brightness;version;mode;speed;speed mode;temperature" and a
-' "\n" (in mode 3, field 2 is the reading and field 3 its code), and it answers each command of
-' its mode by changing its state. Options, all optional:
+' While the port is open, every 100 ms it sends the line
+' "5;board;state;brightness;version;mode;speed;speed mode;temperature" and a "\n" (in mode 3,
+' field 2 is the reading and field 3 its code), and it answers each command of its mode by
+' changing its state. Options, all optional:
 '   port=PATH    the link to the pseudo-terminal (default /dev/ttyACM0)
 '   mode=1|2|3   1 LED strip, 2 fan, 3 multimeter (default 1)
 '   board=1|2|3  1 Nano old bootloader, 2 Nano new bootloader, 3 Uno (default 1)
@@ -40,7 +41,7 @@ Module Board
     Dim Speed As Integer = 1255
     ' 1 manual, 2 auto.
     Dim SpeedMode As Integer = 1
-    Dim Reading As String = "0"
+    Dim Reading As String
     ' 1 Ω, 2 V, 3 µF, 4 nF, 10 measuring a capacitor, 11 no capacitor.
     Dim Code As Integer = 1
     Dim MeasuredAt As Date = Date.MaxValue
