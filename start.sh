@@ -2,7 +2,7 @@
 # Builds ArduCenter, starts the board stand-in with the options given (mode=1|2|3, board=, version=,
 # temp=, ohm=, volt=, cap=, foreign, port=; see stubs/Board/Board.vb) on /dev/ttyACM0, then the
 # program through the launcher with the modem-line ioctl stand-in preloaded. With DISPLAY unset it
-# starts Xvfb first.
+# starts Xvfb and openbox first.
 set -euo pipefail
 cd "$(dirname "$0")"
 source .ci/display.sh
