@@ -561,7 +561,7 @@ Public Class GUI_Home
             TimerAnimazioni.Stop()
             If info.Text = "Disconnesso" Then
                 Connessione.Image = My.Resources.ONUSB1
-                Connessione.Enabled = Enabled
+                Connessione.Enabled = True
                 Ricarica.Image = My.Resources.Ricarica2
                 Ricarica.Enabled = True
                 Disconnetti.Image = My.Resources.OFF_USBDis

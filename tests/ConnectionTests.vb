@@ -23,6 +23,23 @@ Public Class ConnectionTests
     End Sub
 
     <Test>
+    Public Sub PortThatCannotOpenShowsTheErrorThenTheUserConnects()
+        Dim shown = MessageBoxes.Count
+        ReadingMs = 1500
+        Try
+            Connect("/tmp/arducenter-no-such-port")
+        Finally
+            ReadingMs = 0
+        End Try
+        Assert.AreEqual(shown + 1, MessageBoxes.Count)
+        StringAssert.Contains("Errore: ", MessageBoxes.Last())
+        WaitFor(Function() Home.Ricarica.Enabled, "the connect animation to end")
+        ConnectBoard("mode=1", "board=3", "version=1.4")
+        Assert.AreEqual("Connesso", Home.info.Text)
+        Assert.AreEqual(" V : 1.4", Home.VerID.Text)
+    End Sub
+
+    <Test>
     Public Sub DeviceOfAnotherKindIsDroppedAfterTheCheck()
         Dim shown = MessageBoxes.Count
         Connect(StartBoard("foreign"))
@@ -54,7 +71,7 @@ Public Class ConnectionTests
         OpenTab(Home.BtnAudio)
         Dim shown = MessageBoxes.Count
         StopBoard()
-        Click(Audio.BtnOFF)
+        Click(Audio.BtnLuceMod)
         WaitFor(Function() MessageBoxes.Count > shown, "the message")
         StringAssert.Contains("Ops l'Arduino si è scollegato", MessageBoxes.Last())
         Assert.AreEqual("Disconnesso", Home.info.Text)

@@ -30,6 +30,7 @@ Public Class FanTests
     <Test>
     Public Sub BrightnessAndSpeedEdgesEnableTheOtherButton()
         Click(Fan.BtnLuceMod)
+        WaitFor(Function() Fan.BtnLOW.Enabled, "white light reported")
         Click(Fan.BtnLOW)
         Click(Fan.BtnSpeedLow)
         Assert.AreEqual(5, Fan.TrackLuminosità.Value)
@@ -71,6 +72,7 @@ Public Class FanTests
     <Test>
     Public Sub DebugModeEnablesTheResetWhichRestoresTheMaxima()
         Click(Fan.BtnLuceMod)
+        WaitFor(Function() Fan.BtnLOW.Enabled, "white light reported")
         Click(Fan.BtnLOW)
         Click(Fan.BtnSpeedLow)
         WaitFor(Function() Not Fan.BtnLOW.Enabled And Not Fan.BtnSpeedLow.Enabled, "brightness 5 and speed 1000 reported")

@@ -26,6 +26,7 @@ Public Class StripTests
     <Test>
     Public Sub BrightnessEdgesEnableTheOtherButton()
         Click(Audio.BtnLuceMod)
+        WaitFor(Function() Audio.BtnLOWL.Enabled, "white light reported")
         Click(Audio.BtnLOWL)
         Assert.AreEqual(5, Audio.Audio_Luminosità.Value)
         WaitFor(Function() Not Audio.BtnLOWL.Enabled And Audio.BtnMaxL.Enabled, "brightness 5 reported")

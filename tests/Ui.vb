@@ -47,6 +47,9 @@ Public Module Ui
     ''' <summary>The text of each message box shown, which a timer answers with OK.</summary>
     Public ReadOnly MessageBoxes As New List(Of String)
     Private WithEvents Answerer As Windows.Forms.Timer
+    ''' <summary>How long the user reads a box before pressing OK.</summary>
+    Public ReadingMs As Integer = 0
+    Private ReadOnly BoxesSeen As New Dictionary(Of Form, DateTime)
 
     ''' <summary>Shows the main window as the start does, if it is not open.</summary>
     Public Sub ShowHome()
@@ -60,6 +63,9 @@ Public Module Ui
 
     Private Sub Answer() Handles Answerer.Tick
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
+            If Not BoxesSeen.ContainsKey(box) Then BoxesSeen(box) = DateTime.Now
+            If DateTime.Now < BoxesSeen(box).AddMilliseconds(ReadingMs) Then Continue For
+            BoxesSeen.Remove(box)
             MessageBoxes.Add(String.Join("|", From f In box.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
                                               Where f.FieldType Is GetType(String) Select f.GetValue(box)))
             box.Close()
@@ -121,8 +127,9 @@ Public Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Clicks the control, which a user can do only while it is enabled.</summary>
     Public Sub Click(c As Control)
-        Raise(c, "OnClick", EventArgs.Empty)
+        If c.Enabled Then Raise(c, "OnClick", EventArgs.Empty)
     End Sub
 
     Public Sub DoubleClick(c As Control)
