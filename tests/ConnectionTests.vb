@@ -92,4 +92,25 @@ Public Class ConnectionTests
         Assert.IsTrue(Home.PanelHome.Controls.Contains(Fan))
         Assert.IsTrue(Home.PanelHome.Visible)
     End Sub
+
+    <Test>
+    Public Sub EveryControlOfEachPanelLiesInsidePanelHome()
+        ConnectBoard("mode=1")
+        Dim outside As New List(Of String)
+        Dim opens As Action() = {Sub() OpenTab(Home.BtnAudio), Sub() OpenTab(Home.BtnFan), Sub() OpenTab(Home.BtnHUB),
+                                 Sub() Click(Hub.BtnMultimetro), Sub() Click(Home.Btn_Info)}
+        For Each open In opens
+            open()
+            AddOutside(Home.PanelHome, outside)
+        Next
+        CollectionAssert.IsEmpty(outside)
+    End Sub
+
+    Private Shared Sub AddOutside(parent As Control, outside As List(Of String))
+        For Each c As Control In parent.Controls
+            Dim bounds = Home.PanelHome.RectangleToClient(parent.RectangleToScreen(c.Bounds))
+            If Not Home.PanelHome.ClientRectangle.Contains(bounds) Then outside.Add(c.Name & " " & bounds.ToString())
+            AddOutside(c, outside)
+        Next
+    End Sub
 End Class
