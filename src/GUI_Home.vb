@@ -161,6 +161,8 @@ Public Class GUI_Home
         panel.TopLevel = False 'definisce che la form non è di livello superiore e anche il pannello lo riporta al superiore rispetto lo mek 
         PanelHome.Controls.Add(panel) 'aggiunge il pannello ora libero
         panel.Show()
+        panel.Hide() 'nascosta e rimostrata: sotto Mono rimette gli oggetti nel loro ordine se la form era già aperta
+        panel.Show()
 
     End Sub
 

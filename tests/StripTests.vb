@@ -59,4 +59,16 @@ Public Class StripTests
         Assert.AreEqual(Color.Gold, Audio.ColorBarID.BackColor)
         Assert.IsTrue(swatches.All(Function(s) s.BorderStyle = BorderStyle.None))
     End Sub
+
+    <Test>
+    Public Sub OpenedAgainTheSwatchesShowAboveTheBackground()
+        OpenTab(Home.BtnFan)
+        OpenTab(Home.BtnAudio)
+        Pump(300)
+        Dim centre = Audio.BtnRosso.PointToScreen(New Point(Audio.BtnRosso.Width \ 2, Audio.BtnRosso.Height \ 2))
+        Using shot As New Bitmap(1, 1), g = Graphics.FromImage(shot)
+            g.CopyFromScreen(centre, Point.Empty, shot.Size)
+            Assert.AreEqual(Color.Red.ToArgb(), shot.GetPixel(0, 0).ToArgb())
+        End Using
+    End Sub
 End Class
