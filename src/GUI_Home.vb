@@ -47,12 +47,15 @@ Public Class GUI_Home
     End Sub 'applica la grafica
 
     ''' <summary>
-    ''' The form has no border. Releasing capture and sending WM_SYSCOMMAND with this value starts
-    ''' the system move loop, as if the title bar were being dragged.
+    ''' The form has no border. While the left button is held, releasing capture and sending
+    ''' WM_SYSCOMMAND with this value starts the system move loop, as if the title bar were being
+    ''' dragged.
     ''' </summary>
     Private Sub GUI_Home_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove 'quando il mode ruota premi il tasto sinsitro plese stringi maus sposta
-        ReleaseCapture()
-        SendMessage(Handle, &H112&, &HF012&, 0&)
+        If e.Button = MouseButtons.Left Then
+            ReleaseCapture()
+            SendMessage(Handle, &H112&, &HF012&, 0&)
+        End If
         'ho anche preso l'ick per fare lo spostamento della finestra 
     End Sub
 

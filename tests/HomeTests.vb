@@ -29,7 +29,7 @@ Public Class HomeTests
     <Test>
     Public Sub WindowSurvivesADragMinimizesAndCloses()
         ShowHome()
-        Hover(Home)
+        Drag(Home)
         Click(Home.Nascondi)
         WaitFor(Function() Home.WindowState = FormWindowState.Minimized, "the window to minimize")
         Home.WindowState = FormWindowState.Normal

@@ -140,6 +140,11 @@ Public Module Ui
         Raise(c, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
     End Sub
 
+    ''' <summary>Moves the mouse over the control with the left button held.</summary>
+    Public Sub Drag(c As Control)
+        Raise(c, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 1, 1, 0))
+    End Sub
+
     ''' <summary>Hovers a tab, which shows its bar, then clicks it.</summary>
     Public Sub OpenTab(tab As Control)
         Hover(tab)
