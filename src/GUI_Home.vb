@@ -355,7 +355,11 @@ Public Class GUI_Home
             ' the rest arrives.
             ReceivedSerial = SerialPort1.ReadLine() ' legge il sponse 
         Catch ex As Exception
-
+            ' Se la porta era ancora aperta la scheda si è persa: la Home si scollega e lo dice, come per una scrittura fallita
+            If SerialPort1.IsOpen Then BeginInvoke(New MethodInvoker(Sub()
+                                                                        ErrorBtnSerialPort()
+                                                                        MsgBox("Ops l'Arduino si è scollegato prova a Connetterti ora")
+                                                                    End Sub))
             SerialPort1.Close() ' è l ipotesi da fare 
         End Try
     End Sub
