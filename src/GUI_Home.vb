@@ -18,6 +18,7 @@ Public Class GUI_Home
     Dim AnimaCon As String = 0
     Dim AnimaRic As String = 0
     Dim AnimaDis As String = 0
+    Dim FontDati As New Font("Verdana", 18, FontStyle.Bold) 'un solo font per i dati in arrivo, non uno nuovo a ogni tick
     Private Declare Sub ReleaseCapture Lib "user32.DLL" () 'LO uso per spostare la form senza barra titolo
     Private Declare Sub SendMessage Lib "user32.DLL" _
             (ByVal hWnd As IntPtr, ByVal wMsg As Integer,
@@ -412,7 +413,7 @@ Public Class GUI_Home
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick 'questo il frequenzimetro, questo è il tempo di campioanmento dato dal timer per questo ho 20 colpi se trovi 4000 1 chip 96e contro ilumino crescita  
         GUI_INFO.Dati_Seriale.Text = "Dati in arrivo: " + ReceivedSerial ' chiama da altra form per imosatare i dati in ingresso su di esso per websocket
-        GUI_INFO.Dati_Seriale.Font = New Font("Verdana", 18, FontStyle.Bold)
+        GUI_INFO.Dati_Seriale.Font = FontDati
         Dim test As String
         test = ReceivedSerial
         Dim dati() As String
