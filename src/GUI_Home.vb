@@ -112,6 +112,7 @@ Public Class GUI_Home
                 info.ForeColor = Color.Lime 'e impsota come colroe lime
                 Disconnetti.Image = My.Resources.OFFUSB 'ricarico il tasto disconetti 
                 Disconnetti.Enabled = True 'sblocco il tasto disconetti
+                Connessione.Enabled = False 'blocco il tasto connetti finché la porta è aperta, Disxx lo sblocca
                 'trimer carica start
                 TimerCarica.Start() 'questo controlla con le lennte ritardatario che sia caricato tutto cioè che sia stata fatta l ultimma acquisizione correttamente
                 S_COM.Enabled = False 'blocco elenco selezione com così da non fare casini 
