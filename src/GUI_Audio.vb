@@ -365,14 +365,14 @@ Public Class GUI_Audio
             BtnSmax.Enabled = True
         End If
     End Sub
-    Private Function SetVol() As Integer
+    Private Sub SetVol()
         Dim enumerator As New MMDeviceEnumerator()
         Dim device As MMDevice = enumerator.GetDefaultAudioEndpoint(EDataFlow.eRender, ERole.eMultimedia)
         ' The endpoint takes a scalar from 0.0 to 1.0, so Svol 50 becomes 0.5.
         device.AudioEndpointVolume.MasterVolumeLevelScalar = Svol / 100.0F
-    End Function
+    End Sub
     Private Function GetVol() As Integer
-        Dim MuteVal As Integer = False
+        Dim MuteVal As Integer = 0
         Dim enumerator As New MMDeviceEnumerator()
         Dim device As MMDevice = enumerator.GetDefaultAudioEndpoint(EDataFlow.eRender, ERole.eMultimedia)
         Dim tmp As Integer = 0
