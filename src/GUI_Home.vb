@@ -336,7 +336,7 @@ Public Class GUI_Home
         ' Reset so the next connection starts over: CK makes the first tick refresh again, and "0"
         ' in ReceivedSerial keeps an old line from passing the "5" check.
         CK = 1
-        ReceivedSerial = CStr(0)
+        ReceivedSerial = "0"
         Blocco = 0
         Connessione.Image = My.Resources.ONUSB
         Connessione.Enabled = True
@@ -371,11 +371,8 @@ Public Class GUI_Home
     ''' to the 50 ms data timer.
     ''' </summary>
     Sub Verifica()
-        Dim test As String
-        test = ReceivedSerial
-        Dim separatore() As String
-        separatore = Split(test, ";")
-        If separatore(0) = "5" Then
+        Dim dati() As String = Split(ReceivedSerial, ";")
+        If dati(0) = "5" Then
             Timer1.Start()
             TimerCarica.Stop() 'se trova il primo valido interrompe il conteggio(S_copy)
         Else
@@ -386,11 +383,8 @@ Public Class GUI_Home
     End Sub
 
     Private Sub TimerCarica_Tick(sender As Object, e As EventArgs) Handles TimerCarica.Tick 'quindi vediamo a cosa serve sta roba 
-        Dim test As String
-        test = ReceivedSerial
-        Dim separatore() As String
-        separatore = Split(test, ";") 'leggi robba doppio paitneto eh 
-        If separatore(0) = "5" Then
+        Dim dati() As String = Split(ReceivedSerial, ";") 'leggi robba doppio paitneto eh 
+        If dati(0) = "5" Then
             Timer1.Start()
             TimerCarica.Stop() 'se trova il primo valido interrompe il conteggio
         Else
@@ -415,10 +409,7 @@ Public Class GUI_Home
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick 'questo il frequenzimetro, questo è il tempo di campioanmento dato dal timer per questo ho 20 colpi se trovi 4000 1 chip 96e contro ilumino crescita  
         GUI_INFO.Dati_Seriale.Text = "Dati in arrivo: " + ReceivedSerial ' chiama da altra form per imosatare i dati in ingresso su di esso per websocket
         GUI_INFO.Dati_Seriale.Font = FontDati
-        Dim test As String
-        test = ReceivedSerial
-        Dim dati() As String
-        dati = Split(test, ";")
+        Dim dati() As String = Split(ReceivedSerial, ";")
         GUI_Audio.RX = ReceivedSerial
         GUI_Fan.RX = ReceivedSerial
         GUI_Multimetro.RX = ReceivedSerial
@@ -426,7 +417,7 @@ Public Class GUI_Home
             Aggiorna()
             Me.Cursor = Cursors.Default
             Connessione.Cursor = Cursors.Default
-            CK = CStr(0)
+            CK = 0
             Blocco = 0
         End If
         ' A line with fewer than six fields, or a non-numeric field 5, throws here. The empty
@@ -473,10 +464,7 @@ Public Class GUI_Home
 
     Sub Aggiorna() 'questo è il riassuntone di configurazione vedi pagina e risorce per il codice della risorsa cera un errore che maschera tutte le cose io allora l'ho corretto riassumi 
         Try
-            Dim test As String
-            test = ReceivedSerial
-            Dim dati() As String
-            dati = Split(test, ";")
+            Dim dati() As String = Split(ReceivedSerial, ";")
             If dati(5) = 1 Then
                 StatoDebug = 1
                 GUI_Audio.Audio_Luminosità.Enabled = True
