@@ -203,33 +203,33 @@ Public Class GUI_Fan
     ''' UI thread.
     ''' </summary>
     Public Sub TX()
-        Dim sr As String() = Split(RX, ";")
-        ' RX must split into at least nine fields, because sr(8) is read further down. A shorter
+        Dim campi As String() = Split(RX, ";")
+        ' RX must split into at least nine fields, because campi(8) is read further down. A shorter
         ' line throws IndexOutOfRangeException, and nothing here catches it. The slider, speed and
         ' temperature part runs only when field 5 is "2". The light-mode part below runs whatever
         ' field 5 holds.
-        If sr(5) = "2" Then
-            If sr(2) <> "1" Then
-                ' sr(3) is text compared with numbers, so VB converts it, and non-numeric text
+        If campi(5) = "2" Then
+            If campi(2) <> "1" Then
+                ' campi(3) is text compared with numbers, so VB converts it, and non-numeric text
                 ' throws InvalidCastException. At 255 only the low button stays enabled, and at 5
                 ' only the max button does. From 6 to 254 both are enabled. A value outside 5 to
                 ' 255 leaves both as they were.
-                If sr(3) = 255 Then
+                If campi(3) = 255 Then
                     BtnLOW.Enabled = True
                     BtnMax.Enabled = False
                 End If
-                If sr(3) = 5 Then
+                If campi(3) = 5 Then
                     BtnLOW.Enabled = False
                     BtnMax.Enabled = True
                 End If
-                If sr(3) >= 6 And sr(3) <= 254 Then
+                If campi(3) >= 6 And campi(3) <= 254 Then
                     BtnLOW.Enabled = True
                     BtnMax.Enabled = True
                 End If
 
             End If
             ' In mode 1 (off), both brightness buttons are disabled whatever field 3 holds.
-            If sr(2) = "1" Then
+            If campi(2) = "1" Then
                 BtnLOW.Enabled = False
                 BtnMax.Enabled = False
             End If
@@ -237,8 +237,8 @@ Public Class GUI_Fan
 
             ' Field 7 "1" is manual speed and "2" is auto. Field 8 is shown as the temperature in
             ' both cases.
-            If sr(7) = "1" Then
-                lnTemp.Text = sr(8) & "°C"
+            If campi(7) = "1" Then
+                lnTemp.Text = campi(8) & "°C"
                 lnTemp.ForeColor = Color.Gold
                 BtnAutoVelocità.Text = "Velocità Manuale"
                 BtnAutoVelocità.Location = New System.Drawing.Point(483, 115)
@@ -247,21 +247,21 @@ Public Class GUI_Fan
                 ' Field 6 follows the same rule on the speed range. At 1255 only the low button is
                 ' enabled, and at 1000 only the max button. From 1001 to 1254 both are enabled,
                 ' and any other value changes neither.
-                If sr(6) = 1255 Then
+                If campi(6) = 1255 Then
                     BtnSpeedLow.Enabled = True
                     BtnSpeedMax.Enabled = False
                 End If
-                If sr(6) = 1000 Then
+                If campi(6) = 1000 Then
                     BtnSpeedLow.Enabled = False
                     BtnSpeedMax.Enabled = True
                 End If
-                If sr(6) >= 1001 And sr(6) <= 1254 Then
+                If campi(6) >= 1001 And campi(6) <= 1254 Then
                     BtnSpeedLow.Enabled = True
                     BtnSpeedMax.Enabled = True
                 End If
             End If
-            If sr(7) = "2" Then
-                lnTemp.Text = sr(8) & "°C"
+            If campi(7) = "2" Then
+                lnTemp.Text = campi(8) & "°C"
                 lnTemp.ForeColor = Color.Red
                 BtnAutoVelocità.Text = "Velocità Auto"
                 BtnAutoVelocità.Location = New System.Drawing.Point(505, 115)
@@ -277,7 +277,7 @@ Public Class GUI_Fan
         ' gives 2 (light), and 309 gives 10 (RGB). The colour codes 302 to 308 give 3 to 9, for
         ' red, green, blue, light blue, orange, violet and yellow. Any other value leaves every
         ' control as it was.
-        If sr(2) = "2" Then
+        If campi(2) = "2" Then
             BtnLuceMod.Enabled = False
             BtnOFF.Enabled = True
             BtnRGB.Enabled = True
@@ -293,7 +293,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.None
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "1" Then
+        If campi(2) = "1" Then
             BtnOFF.Enabled = False
             BtnLuceMod.Enabled = True
             BtnRGB.Enabled = True
@@ -308,7 +308,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.None
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "10" Then
+        If campi(2) = "10" Then
             BtnRGB.Enabled = False
             BtnLuceMod.Enabled = True
             BtnOFF.Enabled = True
@@ -323,7 +323,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.None
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "3" Then
+        If campi(2) = "3" Then
             BtnRGB.Enabled = True
             BtnLuceMod.Enabled = True
             BtnOFF.Enabled = True
@@ -340,7 +340,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.None
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "5" Then
+        If campi(2) = "5" Then
             BtnRGB.Enabled = True
             BtnLuceMod.Enabled = True
             BtnOFF.Enabled = True
@@ -355,7 +355,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.None
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "9" Then
+        If campi(2) = "9" Then
             BtnRGB.Enabled = True
             BtnLuceMod.Enabled = True
             BtnOFF.Enabled = True
@@ -370,7 +370,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.Fixed3D
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "4" Then
+        If campi(2) = "4" Then
             BtnRGB.Enabled = True
             BtnLuceMod.Enabled = True
             BtnOFF.Enabled = True
@@ -385,7 +385,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.None
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "8" Then
+        If campi(2) = "8" Then
             BtnRGB.Enabled = True
             BtnLuceMod.Enabled = True
             BtnOFF.Enabled = True
@@ -400,7 +400,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.None
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "7" Then
+        If campi(2) = "7" Then
             BtnRGB.Enabled = True
             BtnLuceMod.Enabled = True
             BtnOFF.Enabled = True
@@ -415,7 +415,7 @@ Public Class GUI_Fan
             BtColorYello.BorderStyle = BorderStyle.None
             BtColorLightBlue.BorderStyle = BorderStyle.None
         End If
-        If sr(2) = "6" Then
+        If campi(2) = "6" Then
             BtnRGB.Enabled = True
             BtnLuceMod.Enabled = True
             BtnOFF.Enabled = True

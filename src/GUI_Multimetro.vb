@@ -59,38 +59,38 @@ Public Class GUI_Multimetro
     ''' Sets control properties, so it must run on the UI thread.
     ''' </summary>
     Public Sub TX()
-        Dim ff() As String
+        Dim campi() As String
         ' RX needs at least four ";"-separated fields: field 2 is the reading, field 3 the code.
         ' For example, "a;b;12.5;2" shows "12.5 V".
-        ff = Split(RX, ";")
-        If ff(3) = "1" Then
-            SerialDataMultimetro.Text = ff(2) & " Ω"
+        campi = Split(RX, ";")
+        If campi(3) = "1" Then
+            SerialDataMultimetro.Text = campi(2) & " Ω"
             lnOmetro.ForeColor = Color.Gold
             lnVoltmetro.ForeColor = Color.Gray
             lnCapacimetro.ForeColor = Color.Gray
         End If
-        If ff(3) = "2" Then
-            SerialDataMultimetro.Text = ff(2) & " V"
+        If campi(3) = "2" Then
+            SerialDataMultimetro.Text = campi(2) & " V"
             lnOmetro.ForeColor = Color.Gray
             lnVoltmetro.ForeColor = Color.Gold
             lnCapacimetro.ForeColor = Color.Gray
         End If
-        If ff(3) = "3" Then
-            SerialDataMultimetro.Text = ff(2) & " µF"
+        If campi(3) = "3" Then
+            SerialDataMultimetro.Text = campi(2) & " µF"
             lnOmetro.ForeColor = Color.Gray
             lnVoltmetro.ForeColor = Color.Gray
             lnCapacimetro.ForeColor = Color.Gold
             CalcoloCAP = 0
         End If
-        If ff(3) = "4" Then
-            SerialDataMultimetro.Text = ff(2) & " nF"
+        If campi(3) = "4" Then
+            SerialDataMultimetro.Text = campi(2) & " nF"
             lnOmetro.ForeColor = Color.Gray
             lnVoltmetro.ForeColor = Color.Gray
             lnCapacimetro.ForeColor = Color.Gold
             CalcoloCAP = 0
         End If
         ' Every code other than "10", unknown ones included, restores the normal cursors.
-        If ff(3) = "10" Then
+        If campi(3) = "10" Then
             SerialDataMultimetro.Text = " Attendere "
             CalcoloCAP = 1
             Me.Cursor = Cursors.WaitCursor
@@ -103,7 +103,7 @@ Public Class GUI_Multimetro
             BtnVoltmetro.Cursor = Cursors.Hand
             BtnOmetro.Cursor = Cursors.Hand
         End If
-        If ff(3) = "11" Then
+        If campi(3) = "11" Then
             SerialDataMultimetro.Text = " No CAP "
             lnOmetro.ForeColor = Color.Gray
             lnVoltmetro.ForeColor = Color.Gray
