@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class GUI_Hub_APP
     Inherits System.Windows.Forms.Form

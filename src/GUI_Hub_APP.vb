@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Public Class GUI_Hub_APP
     Private Sub GUI_Hub_APP_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub

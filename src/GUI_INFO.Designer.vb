@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class GUI_INFO
     Inherits System.Windows.Forms.Form

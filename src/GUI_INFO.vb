@@ -1,5 +1,4 @@
 Imports System.Diagnostics
-Imports System.Windows.Forms
 Public Class GUI_INFO    
     ''' <summary>
     ''' On .NET Framework Process.Start goes through the shell by default, so the address opens in
