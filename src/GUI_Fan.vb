@@ -78,7 +78,7 @@ Public Class GUI_Fan
         End Try
     End Sub
 
-    Private Sub PictureLightBlue_Click(sender As Object, e As EventArgs) Handles BtColorLightBlue.Click
+    Private Sub BtColorLightBlue_Click(sender As Object, e As EventArgs) Handles BtColorLightBlue.Click
         Try
             GUI_Home.SerialPort1.Write("305" & ";")
         Catch ex As Exception
@@ -105,7 +105,7 @@ Public Class GUI_Fan
         End Try
     End Sub
 
-    Private Sub PictureYellow_Click(sender As Object, e As EventArgs) Handles BtColorYello.Click
+    Private Sub BtColorYello_Click(sender As Object, e As EventArgs) Handles BtColorYello.Click
         Try
             GUI_Home.SerialPort1.Write("308" & ";")
         Catch ex As Exception

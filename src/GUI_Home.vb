@@ -189,7 +189,7 @@ Public Class GUI_Home
 
     End Sub 'mbe tutta la roba in giallo la veddiamo a parte 
 
-    Private Sub BtnBici_Click(sender As Object, e As EventArgs) Handles BtnHUB.Click
+    Private Sub BtnHUB_Click(sender As Object, e As EventArgs) Handles BtnHUB.Click
         ' This tab also accepts DarkGoldenrod as well as Gray.
         If InBici.BackColor = Color.Gray Or InBici.BackColor = Color.DarkGoldenrod Then
             PanelHome.Visible = True
@@ -240,14 +240,14 @@ Public Class GUI_Home
 
 
     '- effetto evidenziatore per tasti
-    Private Sub BtnBici_MouseMove(sender As Object, e As MouseEventArgs) Handles BtnHUB.MouseMove
+    Private Sub BtnHUB_MouseMove(sender As Object, e As MouseEventArgs) Handles BtnHUB.MouseMove
         If InBici.Visible = False Then 'inserimento semplice anzi vedi EDITOR B
             InBici.Visible = True
             InBici.BackColor = Color.Gray
         End If
     End Sub
 
-    Private Sub BtnBici_MouseLeave(sender As Object, e As EventArgs) Handles BtnHUB.MouseLeave
+    Private Sub BtnHUB_MouseLeave(sender As Object, e As EventArgs) Handles BtnHUB.MouseLeave
         ' Only a hover bar is hidden; the Gold bar of the selected tab stays visible.
         If InBici.BackColor = Color.Gray Then 'ora controlliamo il colore del pannello B che è gray all uscita del mouse del pannello ma significa che non siamo entrati  nella funzione  considerata dall else della funzione principale e quindi no lo vediamo 
             InBici.Visible = False
